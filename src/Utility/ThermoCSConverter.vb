@@ -1,0 +1,56 @@
+Imports DWSIM.Interfaces
+Imports DWSIM.Thermodynamics.BaseClasses
+Imports DWSIM.Interfaces.Enums.GraphicObjects
+Imports DWSIM.Interfaces.Enums
+Imports DWSIM.GlobalSettings.Settings
+
+Namespace Utility
+
+    Public Class ThermoCSConverter
+
+        ''' <summary>
+        ''' Shared across callers and never cleared; the "from||to" key resolves each pair once.
+        ''' </summary>
+        Shared ConversionFactors As New Dictionary(Of String, Double)
+
+        Public Shared Function GetConversionFactor(FromUnit As String, ToUnit As String) As Double
+
+            Dim key = FromUnit + "||" + ToUnit
+
+            Dim factor = 1.0#
+
+            If ConversionFactors.ContainsKey(key) Then
+                factor = ConversionFactors(key)
+            Else
+                ' Only the pressure table is searched; on any failure the factor stays 1.0 and is
+                ' cached as such.
+                Try
+                    Dim fu = FlowSheet.FlowsheetUnitSystems(UnitOfMeasure.pressure)(FromUnit)
+                    Dim tu = FlowSheet.FlowsheetUnitSystems(UnitOfMeasure.pressure)(ToUnit)
+                    factor = FlowSheet.Options.SelectedUnitSystem.GetConvs(fu, tu)
+                Catch
+                End Try
+
+                ConversionFactors.Add(key, factor)
+            End If
+
+            Return factor
+
+        End Function
+
+        Public Shared Function ConvertFromSI(FromUnit As String, input As Double) As Double
+
+            ' On any failure the input is returned unconverted.
+            Try
+                Dim fu = FlowSheet.FlowsheetUnitSystems(UnitOfMeasure.pressure)(FromUnit)
+                Return FlowSheet.Options.SelectedUnitSystem.GetValue(fu, input)
+            Catch
+                Return input
+            End Try
+
+        End Function
+
+
+    End Class
+
+End Namespace
