@@ -18,6 +18,11 @@ Partial Public Class Flowsheet
 
 End Class
 
+Public Class SolveFlowsheetProgressEventArgs
+    Inherits EventArgs
+
+End Class
+
 Namespace Utility
     ''' <summary>
     ''' Members take implicit values 0 to 7 in declaration order, so inserting or reordering

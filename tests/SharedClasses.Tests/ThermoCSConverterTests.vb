@@ -1,0 +1,23 @@
+Imports DWSIM.SharedClasses.Utility
+Imports Xunit
+
+Public Class ThermoCSConverterTests
+
+    <Fact>
+    Public Sub GetConversionFactorConvertsBetweenPressureUnits()
+        Assert.Equal(100.0, ThermoCSConverter.GetConversionFactor("bar", "kPa"), 9)
+        Assert.Equal(101325.0, ThermoCSConverter.GetConversionFactor("atm", "Pa"), 9)
+    End Sub
+
+    <Fact>
+    Public Sub ConvertFromSIExpressesPascalInTheUnit()
+        Assert.Equal(2.5, ThermoCSConverter.ConvertFromSI("bar", 250000.0), 9)
+    End Sub
+
+    <Fact>
+    Public Sub UnknownUnitLeavesValuesUnconverted()
+        Assert.Equal(1.0, ThermoCSConverter.GetConversionFactor("bar", "furlong"))
+        Assert.Equal(5.0, ThermoCSConverter.ConvertFromSI("furlong", 5.0))
+    End Sub
+
+End Class
