@@ -22,13 +22,13 @@ Namespace Utility
             If ConversionFactors.ContainsKey(key) Then
                 factor = ConversionFactors(key)
             Else
-                ' Only the pressure table is searched; on any failure the factor stays 1.0 and is
-                ' cached as such.
+                ' Only the pressure table is searched; a failure is raised and nothing is cached.
                 Try
                     Dim fu = FlowSheet.FlowsheetUnitSystems(UnitOfMeasure.pressure)(FromUnit)
                     Dim tu = FlowSheet.FlowsheetUnitSystems(UnitOfMeasure.pressure)(ToUnit)
                     factor = FlowSheet.Options.SelectedUnitSystem.GetConvs(fu, tu)
-                Catch
+                Catch ex As Exception
+                    Throw New ArgumentException("Cannot convert pressure from " + FromUnit + " to " + ToUnit + ".", ex)
                 End Try
 
                 ConversionFactors.Add(key, factor)
@@ -40,12 +40,12 @@ Namespace Utility
 
         Public Shared Function ConvertFromSI(FromUnit As String, input As Double) As Double
 
-            ' On any failure the input is returned unconverted.
+            ' A failure is raised; the input is never returned unconverted.
             Try
                 Dim fu = FlowSheet.FlowsheetUnitSystems(UnitOfMeasure.pressure)(FromUnit)
                 Return FlowSheet.Options.SelectedUnitSystem.GetValue(fu, input)
-            Catch
-                Return input
+            Catch ex As Exception
+                Throw New ArgumentException("Cannot convert pressure from SI to " + FromUnit + ".", ex)
             End Try
 
         End Function

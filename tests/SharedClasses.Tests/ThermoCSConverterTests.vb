@@ -15,9 +15,10 @@ Public Class ThermoCSConverterTests
     End Sub
 
     <Fact>
-    Public Sub UnknownUnitLeavesValuesUnconverted()
-        Assert.Equal(1.0, ThermoCSConverter.GetConversionFactor("bar", "furlong"))
-        Assert.Equal(5.0, ThermoCSConverter.ConvertFromSI("furlong", 5.0))
+    Public Sub UnknownUnitIsRejectedEachTime()
+        Assert.Throws(Of ArgumentException)(Function() ThermoCSConverter.GetConversionFactor("bar", "furlong"))
+        Assert.Throws(Of ArgumentException)(Function() ThermoCSConverter.GetConversionFactor("bar", "furlong"))
+        Assert.Throws(Of ArgumentException)(Function() ThermoCSConverter.ConvertFromSI("furlong", 5.0))
     End Sub
 
 End Class
