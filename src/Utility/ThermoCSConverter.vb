@@ -24,9 +24,9 @@ Namespace Utility
             Else
                 ' Only the pressure table is searched; a failure is raised and nothing is cached.
                 Try
-                    Dim fu = FlowSheet.FlowsheetUnitSystems(UnitOfMeasure.pressure)(FromUnit)
-                    Dim tu = FlowSheet.FlowsheetUnitSystems(UnitOfMeasure.pressure)(ToUnit)
-                    factor = FlowSheet.Options.SelectedUnitSystem.GetConvs(fu, tu)
+                    Dim fu = Flowsheet.FlowsheetUnitSystems(UnitOfMeasure.pressure)(FromUnit)
+                    Dim tu = Flowsheet.FlowsheetUnitSystems(UnitOfMeasure.pressure)(ToUnit)
+                    factor = Flowsheet.Options.SelectedUnitSystem.GetConvs(fu, tu)
                 Catch ex As Exception
                     Throw New ArgumentException("Cannot convert pressure from " + FromUnit + " to " + ToUnit + ".", ex)
                 End Try
@@ -42,8 +42,8 @@ Namespace Utility
 
             ' A failure is raised; the input is never returned unconverted.
             Try
-                Dim fu = FlowSheet.FlowsheetUnitSystems(UnitOfMeasure.pressure)(FromUnit)
-                Return FlowSheet.Options.SelectedUnitSystem.GetValue(fu, input)
+                Dim fu = Flowsheet.FlowsheetUnitSystems(UnitOfMeasure.pressure)(FromUnit)
+                Return Flowsheet.Options.SelectedUnitSystem.GetValue(fu, input)
             Catch ex As Exception
                 Throw New ArgumentException("Cannot convert pressure from SI to " + FromUnit + ".", ex)
             End Try
